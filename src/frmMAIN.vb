@@ -515,7 +515,7 @@ Public Class frmMAIN
     ''' Inserts the decimal point two digits from the right. For example, 5 gives "0.05", 42 gives
     ''' "0.42", 123 gives "1.23" and 1234 gives "12.34". Values of 10000 or more return "".
     ''' </summary>
-    Private Function GetFirmwareVersion(RegVal As UShort) As String
+    Public Function GetFirmwareVersion(RegVal As UShort) As String
         GetFirmwareVersion = ""
         If RegVal < 10 Then GetFirmwareVersion = "0.0" & RegVal : Exit Function
         If RegVal > 9 And RegVal < 100 Then GetFirmwareVersion = "0." & RegVal : Exit Function
@@ -523,7 +523,7 @@ Public Class frmMAIN
         If RegVal > 999 And RegVal < 10000 Then GetFirmwareVersion = RegVal.ToString.Insert(2, ".") : Exit Function
     End Function
 
-    Private Function GetLastCalDate(RegDate_Month As Integer, RegDate_Year As Integer) As String
+    Public Function GetLastCalDate(RegDate_Month As Integer, RegDate_Year As Integer) As String
         On Error GoTo ErrHandler
         Dim Year As Integer
         If (RegDate_Year And 256) <> 0 Then 'negative year
