@@ -229,14 +229,15 @@ Public Class frmSIMULATOR
 
 		ElseIf Op = WhichOutput.TEMP Then
 			'validate value:
-			If CSng(Value) < MyHS3.MyLimits.TemperatureSimLimits(0) Then
+			' The limits are in °C and the value in the probe's unit.
+			If CSng(Value) < If(MyHS3.MyParameters.TemperatureUnit = classHS3.TUnit.DEGF, DegCtoF(MyHS3.MyLimits.TemperatureSimLimits(0)), CSng(MyHS3.MyLimits.TemperatureSimLimits(0))) Then
 				If MyHS3.MyParameters.TemperatureUnit = classHS3.TUnit.DEGF Then
 					ErrorString = "Temperature value lower than low limit of " & DegCtoF(MyHS3.MyLimits.TemperatureSimLimits(0)) & "°F"
 				Else
 					ErrorString = "Temperature value lower than low limit of " & MyHS3.MyLimits.TemperatureSimLimits(0) & "°C"
 				End If
 			End If
-			If CSng(Value) > MyHS3.MyLimits.TemperatureSimLimits(1) Then
+			If CSng(Value) > If(MyHS3.MyParameters.TemperatureUnit = classHS3.TUnit.DEGF, DegCtoF(MyHS3.MyLimits.TemperatureSimLimits(1)), CSng(MyHS3.MyLimits.TemperatureSimLimits(1))) Then
 				If MyHS3.MyParameters.TemperatureUnit = classHS3.TUnit.DEGF Then
 					ErrorString = "Temperature value higher than high limit of " & DegCtoF(MyHS3.MyLimits.TemperatureSimLimits(1)) & "°F"
 				Else

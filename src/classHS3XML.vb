@@ -41,9 +41,10 @@ Public Class classHS3XML
                 End Select
             End While
         Catch ex As Exception
-            ' Any exception, including a missing file, ends up here and returns Nothing.
+            ' Any exception, including a missing file, is reported here and passed on, so that
+            ' frmCONNECT falls back to its defaults.
             MsgBox("Could not find XML file HS3data.xml", MsgBoxStyle.Critical, "XML file")
-            ReadXML = Nothing
+            Throw
         End Try
         ' Also reached when no element has that name.
         ReadXML = Nothing

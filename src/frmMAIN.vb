@@ -1128,6 +1128,7 @@ SkipTheRest:
             .MyParameters.RH = Format(CType(.MyParameters.RH, Single), "0.00")
             .MyParameters.AbsoluteHumidity = Format(CType(.MyParameters.AbsoluteHumidity, Single), "0.00")
             .MyParameters.TemperatureUnit = classHS3.TUnit.DEGC
+            .MyParameters.IsFitted = True
         End With
     End Sub
     ''' <summary>
@@ -1154,6 +1155,8 @@ SkipTheRest:
             If SIMULATE Then
 
                 SimulateValues()
+                UpdateWindows()
+                DoWholeProcess()
 
             Else
 

@@ -198,10 +198,13 @@ Public Module modHS3
     End Function
 
     ''' <summary>
-    ''' The fixed RH and temperature of a simulator sensor, registers 36 and 37.
+    ''' The fixed RH and temperature of a simulator sensor, registers 36 and 37, and the
+    ''' temperature unit they are in, register 33.
     ''' </summary>
     Public Function ReadFixedOutputs() As Boolean
-        If Not modBUS.ReadHOLDINGREGISTERS(modBUSslave, 36, 2, 600, Nothing) Then Return False
+        If Not modBUS.ReadHOLDINGREGISTERS(modBUSslave, 33, 5, 600, Nothing) Then Return False
+        MyHS3.MyParameters.TemperatureUnit = If(modBUS.modBUSRegisters(33) = 2, classHS3.TUnit.DEGF, classHS3.TUnit.DEGC)
+        MyHS3.MyParameters.strTempUnit = If(modBUS.modBUSRegisters(33) = 2, "°F", "°C")
         MyHS3.MyParameters.FixedRH = GetUnSignedValue(modBUS.modBUSRegisters(36), DivBy.DIV_10)
         MyHS3.MyParameters.FixedTEMP = GetSignedValue(modBUS.modBUSRegisters(37), DivBy.DIV_10)
         Return True

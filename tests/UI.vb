@@ -56,6 +56,9 @@ Friend Module UI
     ''' </summary>
     Public Sub WriteSettings(Optional ByVal Text As String = Nothing)
         If Text Is Nothing Then Text = IO.File.ReadAllText(IO.Path.Combine(StubsFolder, "..", "src", "HS3data.xml"))
+        ' classHS3XML.ReadXML leaves its readers open until they are collected.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         IO.File.WriteAllText(IO.Path.Combine(Application.StartupPath, "HS3data.xml"), Text)
     End Sub
 
@@ -78,16 +81,28 @@ Friend Module UI
 
     Private Sub AnswerMessageBoxes(ByVal sender As Object, ByVal e As EventArgs)
         For Each Box As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If Not Box.GetType().Name.Contains("MessageBox") OrElse Not Box.Visible Then Continue For
-            Dim Field As FieldInfo = Box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-            Dim Text As String = Box.Text & ": " & CStr(Field.GetValue(Box))
+            If Box.GetType().Name <> "MessageBoxForm" OrElse Not Box.Visible Then Continue For
+            Dim Text As String = Box.Text & ": " & CStr(Field(Box, "msgbox_text"))
             Messages.Add(Text)
+            Dim Buttons() As Button = CType(Field(Box, "buttons"), Button()).Where(Function(b) b IsNot Nothing).ToArray()
             Dim Reply As DialogResult = Answer(Text)
-            Dim Buttons = Box.Controls.OfType(Of Button)().ToList()
-            If Reply = DialogResult.Yes AndAlso Not Buttons.Any(Function(b) b.DialogResult = DialogResult.Yes) Then Reply = Buttons(0).DialogResult
-            Box.DialogResult = Reply
+            Dim Chosen As Button = Buttons.FirstOrDefault(Function(b) b.Text.Replace("&", "") = Reply.ToString())
+            If Chosen Is Nothing Then Chosen = Buttons(0)
+            Chosen.PerformClick()
         Next
     End Sub
+
+    ''' <summary>
+    ''' A click on the control of that name, as the user gives it (labels and protected buttons too).
+    ''' </summary>
+    Public Sub ClickOn(ByVal Frm As Form, ByVal Name As String)
+        Dim Target As Control = Frm.Controls.Find(Name, True)(0)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, {EventArgs.Empty})
+    End Sub
+
+    Private Function Field(ByVal Target As Object, ByVal Name As String) As Object
+        Return Target.GetType().GetField(Name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Target)
+    End Function
 
     ''' <summary>
     ''' Writes the probe stand-in's register file with some registers changed from the shipped one.
@@ -104,18 +119,41 @@ Friend Module UI
     Public ReadOnly Property StubsFolder As String = Environment.GetEnvironmentVariable("HS3_STUBS")
 
     ''' <summary>
-    ''' Starts the program as its start does (frmCONNECT's Load) and connects to the probe stand-in
-    ''' at SlaveAddress. Returns whether it connected.
+    ''' Opens the connection console as the program's start does (frmCONNECT's Load), with the
+    ''' probe stand-in's registers as shipped but for Changes (register, value pairs), and connects
+    ''' to it at SlaveAddress. Returns whether Continue was offered.
     ''' </summary>
-    Public Function Connect(Optional ByVal SlaveAddress As Integer = 1) As Boolean
-        Messages.Clear()
+    Public Function Connect(ByVal SlaveAddress As Integer, ByVal ParamArray Changes() As Integer) As Boolean
+        SetProbeRegisters(Changes)
         Run(Sub()
+                ' Hidden, not closed: closing the main window quits the program.
+                For Each Open As Form In Application.OpenForms.Cast(Of Form).ToList()
+                    If Open IsNot Forms.frmCONNECT Then Open.Hide()
+                Next
                 Forms.frmCONNECT.Show()
+                Forms.frmCONNECT.InitMe()
                 Forms.frmCONNECT.comboCOMMNUM.SelectedItem = Environment.GetEnvironmentVariable("HS3_PORT")
                 Forms.frmCONNECT.comboSLAVEADDR.SelectedItem = SlaveAddress
+                Messages.Clear()
                 Forms.frmCONNECT.btnCONNECT.PerformClick()
             End Sub)
         Return [Get](Function() Forms.frmCONNECT.btnCONTINUE.Enabled)
+    End Function
+
+    ''' <summary>
+    ''' Connects at address 1 and continues to the options window.
+    ''' </summary>
+    Public Sub ConnectAndContinue(ByVal ParamArray Changes() As Integer)
+        Assert.True(Connect(1, Changes), String.Join("|", Messages))
+        Run(Sub() Forms.frmCONNECT.btnCONTINUE.PerformClick())
+    End Sub
+
+    ''' <summary>
+    ''' A register as the probe stand-in now holds it, read through the program's own Modbus master.
+    ''' </summary>
+    Public Function ProbeRegister(ByVal Register As Integer) As Integer
+        Assert.True([Get](Function() modBUS.ReadRegister(modBUSslave, Register, 1, 600, Nothing)), modBUS.STATUS)
+        Return modBUS.modBUSRegisters(Register)
     End Function
 
 End Module
