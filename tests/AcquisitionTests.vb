@@ -23,10 +23,50 @@ Public Class AcquisitionTests
             Assert.Contains("Power supply voltage too low", [Get](Function() Forms.frmERRORS.txtERRORS.Text))
             Assert.True([Get](Function() Forms.frmERRORS.Visible))
             Wait(2500)
-            Dim Values = CType(GetType(AxiStripChartXControl.AxiStripChartX).GetField("Values", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue([Get](Function() Forms.frmMAIN.Chart)), List(Of Double()))
-            Assert.Contains(Values, Function(v) v(0) = 45.3 And v(1) = -5.2)
+            Assert.Contains(ChartState(Of List(Of Double()))("Values"), Function(v) v(0) = 45.3 And v(1) = -5.2)
         Finally
             Run(Sub() Forms.frmMAIN.tmrmodBUSSERIAL.Stop())
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' What the chart stand-in was given, which it keeps private as the real control does.
+    ''' </summary>
+    Private Function ChartState(Of T)(ByVal Name As String) As T
+        Return [Get](Function() CType(GetType(AxiStripChartXControl.AxiStripChartX).GetField(Name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Forms.frmMAIN.Chart), T))
+    End Function
+
+    <Fact>
+    Public Sub ChartToolbarAndChartOptionsSetTheChart()
+        StartAcquisition()
+        Dim Chart = [Get](Function() Forms.frmMAIN.Chart)
+        Try
+            Run(Sub() Forms.frmMAIN.btnZOOM.PerformClick())
+            Assert.Equal(iStripChartXControl.TxiStripChartMode.icMouseModeBox, [Get](Function() Chart.ToolBarMode))
+            Run(Sub()
+                    Forms.frmMAIN.btnOPTIONS.PerformClick()
+                    ClickOn(Forms.frmCHARTOPTIONS, "btnHIDEALL")
+                    Forms.frmCHARTOPTIONS.chkTEMPERATURE.Checked = True
+                End Sub)
+            Assert.Equal({False, True, False}, ChartState(Of Boolean())("Visible").Take(3))
+            Run(Sub() ClickOn(Forms.frmCHARTOPTIONS, "btnSHOWALL"))
+            Assert.All(ChartState(Of Boolean())("Visible"), Sub(v) Assert.True(v))
+            Run(Sub()
+                    Forms.frmCHARTOPTIONS.comboSCALETO.SelectedIndex = 1
+                    Forms.frmCHARTOPTIONS.txtYMIN.Text = "-10"
+                    Forms.frmCHARTOPTIONS.txtYMAX.Text = "50"
+                End Sub)
+            Assert.False([Get](Function() Chart.AutoScaleEnabled))
+            Assert.Equal({-10.0, 50.0}, [Get](Function() {Chart.YAxisMin, Chart.YAxisMax}))
+            Run(Sub() ClickOn(Forms.frmCHARTOPTIONS, "btnRESETCHART"))
+            Assert.All(ChartState(Of List(Of Double()))("Values"), Sub(v) Assert.All(v, Sub(y) Assert.True(Double.IsNaN(y))))
+            Assert.Equal(iStripChartXControl.TxiStripChartMode.icMouseModePlot, [Get](Function() Chart.ToolBarMode))
+        Finally
+            Run(Sub()
+                    Forms.frmMAIN.tmrmodBUSSERIAL.Stop()
+                    Forms.frmCHARTOPTIONS.comboSCALETO.SelectedIndex = 0
+                    Forms.frmCHARTOPTIONS.Hide()
+                End Sub)
         End Try
     End Sub
 
@@ -92,6 +132,51 @@ Public Class AcquisitionTests
                     Forms.frmLOGGING.StopLogging()
                 End Sub)
             If LogFile IsNot Nothing Then IO.File.Delete(LogFile.Replace("\", "/"))
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A delayed start and stop take effect with the minutes set on the pickers; rows are written
+    ''' only between them.
+    ''' </summary>
+    <Fact>
+    Public Sub DelayedLoggingStartsAndStopsInTheMinutesSet()
+        ' Leaves some seconds between the click and the start minute.
+        Do While Date.Now.Second >= 50
+            Threading.Thread.Sleep(500)
+        Loop
+        StartAcquisition()
+        Dim LogFile As String = Nothing
+        Dim StartAt As Date = Date.Now.AddSeconds(65)
+        Try
+            Run(Sub()
+                    Forms.frmMAIN.btnLOGGING.Enabled = True
+                    Forms.frmMAIN.btnLOGGING.PerformClick()
+                    ClickOn(Forms.frmLOGGING, "btnAUTOGENERATE")
+                    Forms.frmLOGGING.radioSTARTDELAY.Checked = True
+                    Forms.frmLOGGING.radioSTOPDELAY.Checked = True
+                    Forms.frmLOGGING.dtPICK_START.Value = StartAt
+                    Forms.frmLOGGING.dtPICK_STOP.Value = StartAt.AddMinutes(1)
+                    ClickOn(Forms.frmLOGGING, "btnSTART")
+                End Sub)
+            LogFile = MyLogging.LogFileName.Replace("\", "/")
+            Assert.True(MyLogging.LoggingStartTriggered)
+            Assert.False(MyLogging.LoggingStarted)
+            Dim StartMinute As Date = StartAt.Date.AddHours(StartAt.Hour).AddMinutes(StartAt.Minute)
+            Threading.Thread.Sleep(StartMinute.AddSeconds(3) - Date.Now)
+            Assert.True(MyLogging.LoggingStarted)
+            Assert.Equal("LOGGING", [Get](Function() Forms.frmMAIN.txtLOGGING_INFO.Text))
+            Threading.Thread.Sleep(StartMinute.AddSeconds(63) - Date.Now)
+            Assert.False(MyLogging.LoggingStarted)
+            Assert.Equal("NOT LOGGING", [Get](Function() Forms.frmMAIN.txtLOGGING_INFO.Text))
+            Dim Rows = IO.File.ReadAllLines(LogFile).SkipWhile(Function(l) Not l.StartsWith("Date" & vbTab)).Skip(1)
+            Assert.InRange(Rows.Count(), 11, 13)
+        Finally
+            Run(Sub()
+                    Forms.frmMAIN.tmrmodBUSSERIAL.Stop()
+                    Forms.frmLOGGING.StopLogging()
+                End Sub)
+            If LogFile IsNot Nothing Then IO.File.Delete(LogFile)
         End Try
     End Sub
 

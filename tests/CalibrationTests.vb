@@ -67,4 +67,28 @@ Public Class CalibrationTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub SavedTablesLoadBackTheSame()
+        OpenCalibration()
+        ChosenFile = IO.Path.Combine(IO.Path.GetTempPath(), "hs3-tables.txt")
+        Try
+            Dim Tables = Function() [Get](Function() Forms.frmCALIBRATION.TableLayoutPanel1.Controls.OfType(Of TextBox).Select(Function(t) t.Text).ToList())
+            Dim Saved = Tables()
+            Messages.Clear()
+            Run(Sub() ClickOn(Forms.frmCALIBRATION, "btnSAVE"))
+            Assert.Contains(Messages, Function(m) m.Contains("Calibration tables saved."))
+            Assert.Equal(20, IO.File.ReadAllLines(ChosenFile).Length)
+            Run(Sub()
+                    Forms.frmCALIBRATION.txtCORRH3.Text = "55"
+                    Forms.frmCALIBRATION.txtREFTEMP4.Text = "44"
+                    ClickOn(Forms.frmCALIBRATION, "btnLOAD")
+                End Sub)
+            Assert.Contains(Messages, Function(m) m.Contains("Calibration tables loaded."))
+            Assert.Equal(Saved, Tables())
+        Finally
+            CloseCalibration()
+            IO.File.Delete(ChosenFile)
+        End Try
+    End Sub
+
 End Class

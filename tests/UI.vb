@@ -12,6 +12,10 @@ Friend Module UI
 
     Public Messages As New List(Of String)
     Public Answer As Func(Of String, DialogResult) = Function(m) DialogResult.Yes
+    ''' <summary>
+    ''' The file name that the file dialogs are given, as a user types it and confirms.
+    ''' </summary>
+    Public ChosenFile As String
     Private Host As Control
     Private UIThread As Thread
 
@@ -41,6 +45,20 @@ Friend Module UI
         Dim Result As T
         Run(Sub() Result = Value())
         Return Result
+    End Function
+
+    ''' <summary>
+    ''' Runs Action, which quits the program, and waits until every window of the program is
+    ''' closed. Application.Exit also ends the message loop of the thread that first ran one, so
+    ''' the next Run may start the UI thread afresh.
+    ''' </summary>
+    Public Function Quit(ByVal Action As Action) As Boolean
+        Host.BeginInvoke(Action)
+        For Tries As Integer = 1 To 100
+            If Application.OpenForms.Count = 0 Then Return True
+            Thread.Sleep(100)
+        Next
+        Return False
     End Function
 
     ''' <summary>
@@ -81,6 +99,11 @@ Friend Module UI
 
     Private Sub AnswerMessageBoxes(ByVal sender As Object, ByVal e As EventArgs)
         For Each Box As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Box.GetType().Name = "DialogForm" AndAlso Box.Visible Then
+                Dim Dialog As Object = Field(Box, "owner")
+                CType(Field(Dialog, "fileNameComboBox"), ComboBox).Text = ChosenFile
+                CType(Field(Dialog, "openSaveButton"), Button).PerformClick()
+            End If
             If Box.GetType().Name <> "MessageBoxForm" OrElse Not Box.Visible Then Continue For
             Dim Text As String = Box.Text & ": " & CStr(Field(Box, "msgbox_text"))
             Messages.Add(Text)
@@ -101,7 +124,11 @@ Friend Module UI
     End Sub
 
     Private Function Field(ByVal Target As Object, ByVal Name As String) As Object
-        Return Target.GetType().GetField(Name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Target)
+        Dim Declaring As Type = Target.GetType()
+        Do While Declaring.GetField(Name, BindingFlags.NonPublic Or BindingFlags.Instance) Is Nothing
+            Declaring = Declaring.BaseType
+        Loop
+        Return Declaring.GetField(Name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Target)
     End Function
 
     ''' <summary>
