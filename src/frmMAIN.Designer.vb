@@ -431,7 +431,7 @@ Partial Class frmMAIN
         Me.TableValues.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 88.0!))
         Me.TableValues.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 83.0!))
         Me.TableValues.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 88.0!))
-        Me.TableValues.Controls.Add(Me.lblWVPICE, 0, 10)
+        Me.TableValues.Controls.Add(Me.lblWVPICE, 1, 10)
         Me.TableValues.Controls.Add(Me.Label18, 0, 9)
         Me.TableValues.Controls.Add(Me.lblENTHALPY_, 0, 8)
         Me.TableValues.Controls.Add(Me.Label6, 0, 0)
@@ -482,7 +482,7 @@ Partial Class frmMAIN
         'lblWVPICE
         '
         Me.lblWVPICE.BackColor = System.Drawing.Color.Transparent
-        Me.lblWVPICE.Font = New System.Drawing.Font("Courier New", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblWVPICE.Font = New System.Drawing.Font("Courier New", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblWVPICE.ForeColor = System.Drawing.Color.Gray
         Me.lblWVPICE.Location = New System.Drawing.Point(222, 252)
         Me.lblWVPICE.Margin = New System.Windows.Forms.Padding(2)
@@ -682,7 +682,7 @@ Partial Class frmMAIN
         'lblRH
         '
         Me.lblRH.BackColor = System.Drawing.Color.Transparent
-        Me.lblRH.Font = New System.Drawing.Font("Courier New", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblRH.Font = New System.Drawing.Font("Courier New", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblRH.ForeColor = System.Drawing.Color.Gray
         Me.lblRH.Location = New System.Drawing.Point(222, 27)
         Me.lblRH.Margin = New System.Windows.Forms.Padding(2)
@@ -696,7 +696,7 @@ Partial Class frmMAIN
         'lblTEMP
         '
         Me.lblTEMP.BackColor = System.Drawing.Color.Transparent
-        Me.lblTEMP.Font = New System.Drawing.Font("Courier New", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTEMP.Font = New System.Drawing.Font("Courier New", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblTEMP.ForeColor = System.Drawing.Color.Gray
         Me.lblTEMP.Location = New System.Drawing.Point(222, 52)
         Me.lblTEMP.Margin = New System.Windows.Forms.Padding(2)
@@ -710,7 +710,7 @@ Partial Class frmMAIN
         'lblDP
         '
         Me.lblDP.BackColor = System.Drawing.Color.Transparent
-        Me.lblDP.Font = New System.Drawing.Font("Courier New", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblDP.Font = New System.Drawing.Font("Courier New", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblDP.ForeColor = System.Drawing.Color.Gray
         Me.lblDP.Location = New System.Drawing.Point(222, 77)
         Me.lblDP.Margin = New System.Windows.Forms.Padding(2)
@@ -724,7 +724,7 @@ Partial Class frmMAIN
         'lblFP
         '
         Me.lblFP.BackColor = System.Drawing.Color.Transparent
-        Me.lblFP.Font = New System.Drawing.Font("Courier New", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblFP.Font = New System.Drawing.Font("Courier New", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblFP.ForeColor = System.Drawing.Color.Gray
         Me.lblFP.Location = New System.Drawing.Point(222, 102)
         Me.lblFP.Margin = New System.Windows.Forms.Padding(2)
@@ -738,7 +738,7 @@ Partial Class frmMAIN
         'lblWATERACT
         '
         Me.lblWATERACT.BackColor = System.Drawing.Color.Transparent
-        Me.lblWATERACT.Font = New System.Drawing.Font("Courier New", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblWATERACT.Font = New System.Drawing.Font("Courier New", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblWATERACT.ForeColor = System.Drawing.Color.Gray
         Me.lblWATERACT.Location = New System.Drawing.Point(222, 127)
         Me.lblWATERACT.Margin = New System.Windows.Forms.Padding(2)
@@ -752,7 +752,7 @@ Partial Class frmMAIN
         'lblABSHUM
         '
         Me.lblABSHUM.BackColor = System.Drawing.Color.Transparent
-        Me.lblABSHUM.Font = New System.Drawing.Font("Courier New", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblABSHUM.Font = New System.Drawing.Font("Courier New", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblABSHUM.ForeColor = System.Drawing.Color.Gray
         Me.lblABSHUM.Location = New System.Drawing.Point(222, 152)
         Me.lblABSHUM.Margin = New System.Windows.Forms.Padding(2)
@@ -766,7 +766,7 @@ Partial Class frmMAIN
         'lblWETBULB
         '
         Me.lblWETBULB.BackColor = System.Drawing.Color.Transparent
-        Me.lblWETBULB.Font = New System.Drawing.Font("Courier New", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblWETBULB.Font = New System.Drawing.Font("Courier New", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblWETBULB.ForeColor = System.Drawing.Color.Gray
         Me.lblWETBULB.Location = New System.Drawing.Point(222, 177)
         Me.lblWETBULB.Margin = New System.Windows.Forms.Padding(2)
@@ -780,7 +780,7 @@ Partial Class frmMAIN
         'lblENTH
         '
         Me.lblENTH.BackColor = System.Drawing.Color.Transparent
-        Me.lblENTH.Font = New System.Drawing.Font("Courier New", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblENTH.Font = New System.Drawing.Font("Courier New", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblENTH.ForeColor = System.Drawing.Color.Gray
         Me.lblENTH.Location = New System.Drawing.Point(222, 202)
         Me.lblENTH.Margin = New System.Windows.Forms.Padding(2)
@@ -824,7 +824,7 @@ Partial Class frmMAIN
         'lblWVP
         '
         Me.lblWVP.BackColor = System.Drawing.Color.Transparent
-        Me.lblWVP.Font = New System.Drawing.Font("Courier New", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblWVP.Font = New System.Drawing.Font("Courier New", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblWVP.ForeColor = System.Drawing.Color.Gray
         Me.lblWVP.Location = New System.Drawing.Point(222, 227)
         Me.lblWVP.Margin = New System.Windows.Forms.Padding(2)

@@ -16,6 +16,10 @@ Public Class AcquisitionTests
             Assert.Equal("0.453", [Get](Function() Forms.frmMAIN.lblWATERACT.Text.Trim()))
             Assert.Equal("2548.1", [Get](Function() Forms.frmMAIN.lblWVP.Text.Trim()))
             Assert.Equal("Temperature (°C)", [Get](Function() Forms.frmMAIN.lblTEMPLABEL.Text))
+            ' The value column: Mono draws nothing in a label whose font is taller than the label.
+            Dim Table = [Get](Function() Forms.frmMAIN.TableValues)
+            Assert.Equal(New TableLayoutPanelCellPosition(1, 10), [Get](Function() Table.GetPositionFromControl(Forms.frmMAIN.lblWVPICE)))
+            Assert.All([Get](Function() Table.Controls.Cast(Of Label)().Where(Function(l) Table.GetColumn(l) = 1).Select(Function(l) l.Height - l.Font.Height).ToArray()), Sub(Room) Assert.True(Room >= 0))
             ' Output 1 is RH over 0..100 on 0-1 V: 45.3 % gives 0.453 V.
             Assert.Equal("0.453", [Get](Function() Forms.frmMAIN.lblOP1Volts.Text))
             Assert.True([Get](Function() Forms.frmMAIN.lblERRLINK.Visible))
