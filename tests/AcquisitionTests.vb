@@ -105,6 +105,7 @@ Public Class AcquisitionTests
                 Forms.frmMAIN.btnABOUT.PerformClick()
             End Sub)
         Assert.Contains("Probe serial number: 4242", [Get](Function() Forms.frmABOUT.txtPROBEINFO.Text))
+        Assert.Equal("1.0.0", [Get](Function() Forms.frmABOUT.lblSOFTWAREVERSION.Text))
     End Sub
 
     <Fact>
