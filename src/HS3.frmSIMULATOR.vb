@@ -190,13 +190,13 @@ Public Class frmSIMULATOR
 
 	Private Function WriteValue(ByVal Value As String, ByVal Op As WhichOutput, ByRef Err As String) As Boolean
 		' Register 63 is unlocked before the value is checked or written, and relocked with &HFFFF
-		' only after a successful write. If this first write fails, the method returns False
-		' without assigning Err.
+		' on every path after that, whether the value was written or not.
+		If Not IsNumeric(Value) Then Err = "The value is not a number." : Return False
 		Dim success As Boolean = modBUS.WriteRegister(modBUSslave, 63, 24887) 'unlock diagnostic mode
 
 		Dim ErrorString As String = ""
 
-		If Not success Then Return False
+		If Not success Then Err = "Unable to unlock diagnostic mode." : Return False
 
 		If Op = WhichOutput.RH Then
 			'validate value:
@@ -265,6 +265,7 @@ Public Class frmSIMULATOR
 
 		' Err is assigned on every path that reaches here, and an empty Err means success.
 		If ErrorString <> "" Then
+			modBUS.WriteRegister(modBUSslave, 63, &HFFFF) 'lock diagnostic mode again
 			Err = ErrorString
 			Return False
 		Else

@@ -37,7 +37,11 @@ Public Class SimulatorTests
         Assert.Contains(Messages, Function(m) m.Contains("higher than high limit of 212°F"))
         Apply([Get](Function() Forms.frmSIMULATOR.txtFIXEDRH), "101", "btnAPPLYRH")
         Assert.Contains(Messages, Function(m) m.Contains("RH value higher than high limit of 100"))
-        Assert.Equal({500, 2000}, {36, 37}.Select(Function(r) ProbeRegister(r)))
+        Apply(Temp, "", "btnAPPLYTEMP")
+        Assert.Contains(Messages, Function(m) m.Contains("not a number"))
+        Assert.True([Get](Function() Forms.frmSIMULATOR.btnAPPLYTEMP.Enabled))
+        ' Diagnostic mode is locked again after each refusal.
+        Assert.Equal({500, 2000, 65535}, {36, 37, 63}.Select(Function(r) ProbeRegister(r)))
     End Sub
 
 End Class
