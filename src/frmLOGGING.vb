@@ -128,7 +128,7 @@ Public Class frmLOGGING
 
         saveDIALOG.InitialDirectory = Application.StartupPath & "\Log files\"
 
-        saveDIALOG.ShowDialog()
+        If saveDIALOG.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         MyLogging.LogFileName = saveDIALOG.FileName
 

@@ -413,7 +413,7 @@ Public Class frmMAIN
     ''' </summary>
     Private Sub DoWholeProcess()
         NumberOfReadings += 1
-        If Not tmrSECOND.Enabled Then tmrSECOND.Enabled = True
+        If Not tmrSECOND.Enabled Then NextTime = Nothing : tmrSECOND.Enabled = True
     End Sub
     Public Sub ProcessAnalogOutputs(Registers() As Integer, Optional ByVal JustType As Boolean = False)
 
@@ -932,8 +932,7 @@ SkipTheRest:
     End Sub
     ''' <summary>
     ''' Counts whole seconds, not ticks. NextTime moves forward exactly 1 s each time the clock
-    ''' passes it. After a stall it catches up by only one second per tick, so no seconds are
-    ''' skipped in the counters.
+    ''' passes it. A restart after the timer was stopped schedules the next second from now.
     ''' </summary>
     Private Sub tmrSECOND_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrSECOND.Tick
         Dim S, M, H As TimeSpan
@@ -944,8 +943,8 @@ SkipTheRest:
         ' the next tick.
         tmrSECOND.Enabled = False
 
-        ' NextTime starts as DateTime.MinValue, which equals Nothing. The first tick schedules the
-        ' first second.
+        ' NextTime starts as DateTime.MinValue, which equals Nothing, and is reset to it on each
+        ' restart. The first tick after that schedules the next second.
         If NextTime = Nothing Then NextTime = Now.AddSeconds(1)
 
         If Now() >= NextTime Then
@@ -1170,8 +1169,8 @@ SkipTheRest:
                     GetRegs110to123(modBUS.modBUSRegisters)
 
                     ' This restarts the seconds timer after a communications error stopped it, or
-                    ' after a delayed stop left it disabled.
-                    If Not tmrSECOND.Enabled Then tmrSECOND.Start()
+                    ' after a delayed stop left it disabled. Counting then starts again from now.
+                    If Not tmrSECOND.Enabled Then NextTime = Nothing : tmrSECOND.Start()
 
                     UpdateWindows()
 

@@ -117,9 +117,13 @@ Public Class AcquisitionTests
                     Forms.frmMAIN.btnLOGGING.Enabled = True
                     Forms.frmMAIN.btnLOGGING.PerformClick()
                     ClickOn(Forms.frmLOGGING, "btnAUTOGENERATE")
+                    ' Choosing a file name, then cancelling, keeps the generated one.
+                    ChosenFile = Nothing
+                    ClickOn(Forms.frmLOGGING, "Button2")
                     ClickOn(Forms.frmLOGGING, "btnSTART")
                 End Sub)
             LogFile = MyLogging.LogFileName
+            Assert.Equal(LogFile, [Get](Function() Forms.frmLOGGING.txtLOGFILENAME.Text))
             Wait(6500)
             Dim Lines = IO.File.ReadAllLines(LogFile.Replace("\", "/"))
             Assert.Equal("HS3 LOG FILE", Lines(0))
@@ -128,6 +132,19 @@ Public Class AcquisitionTests
             Assert.Equal(13, Row.Length)
             Assert.Equal({"45.3", "21.4"}, Row.Skip(2).Take(2))
             Assert.Equal("OK", Row(12))
+            ' After the seconds timer stood still (as while the communications error box shows),
+            ' no rows are written afterwards for the seconds it missed.
+            Dim StallStart As TimeSpan = Date.Now.TimeOfDay
+            Run(Sub()
+                    Forms.frmMAIN.tmrmodBUSSERIAL.Stop()
+                    Forms.frmMAIN.tmrSECOND.Stop()
+                End Sub)
+            Threading.Thread.Sleep(8000)
+            Dim StallEnd As TimeSpan = Date.Now.TimeOfDay
+            Run(Sub() Forms.frmMAIN.tmrmodBUSSERIAL.Start())
+            Wait(3000)
+            Dim Stamps = IO.File.ReadAllLines(LogFile.Replace("\", "/")).Where(Function(l) l.EndsWith("OK")).Select(Function(l) TimeSpan.Parse(l.Split(CChar(vbTab))(1)))
+            Assert.DoesNotContain(Stamps, Function(t) t > StallStart.Add(TimeSpan.FromSeconds(1)) And t < StallEnd)
             Messages.Clear()
             Run(Sub() ClickOn(Forms.frmLOGGING, "btnVIEWLOG"))
             Assert.Empty(Messages)
@@ -136,7 +153,7 @@ Public Class AcquisitionTests
                     Forms.frmMAIN.tmrmodBUSSERIAL.Stop()
                     Forms.frmLOGGING.StopLogging()
                 End Sub)
-            If LogFile IsNot Nothing Then IO.File.Delete(LogFile.Replace("\", "/"))
+            If LogFile <> "" Then IO.File.Delete(LogFile.Replace("\", "/"))
         End Try
     End Sub
 

@@ -13,7 +13,8 @@ Friend Module UI
     Public Messages As New List(Of String)
     Public Answer As Func(Of String, DialogResult) = Function(m) DialogResult.Yes
     ''' <summary>
-    ''' The file name that the file dialogs are given, as a user types it and confirms.
+    ''' The file name that the file dialogs are given, as a user types it and confirms; with
+    ''' Nothing they are cancelled.
     ''' </summary>
     Public ChosenFile As String
     Private Host As Control
@@ -102,7 +103,7 @@ Friend Module UI
             If Box.GetType().Name = "DialogForm" AndAlso Box.Visible Then
                 Dim Dialog As Object = Field(Box, "owner")
                 CType(Field(Dialog, "fileNameComboBox"), ComboBox).Text = ChosenFile
-                CType(Field(Dialog, "openSaveButton"), Button).PerformClick()
+                CType(Field(Dialog, If(ChosenFile Is Nothing, "cancelButton", "openSaveButton")), Button).PerformClick()
             End If
             If Box.GetType().Name <> "MessageBoxForm" OrElse Not Box.Visible Then Continue For
             Dim Text As String = Box.Text & ": " & CStr(Field(Box, "msgbox_text"))
