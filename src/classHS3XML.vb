@@ -21,9 +21,9 @@ Public Class classHS3XML
     End Sub
 
     Public Function ReadXML(ByVal WhichElement As String) As String
+        Dim xmlReader As XmlTextReader = Nothing
         Try
             Dim PP As String = Application.StartupPath
-            Dim xmlReader As XmlTextReader = Nothing
             Dim S As String = ""
             xmlReader = New XmlTextReader(PP & "\HS3data.xml")
             ' With no resolver, no external DTDs or entities are fetched while reading.
@@ -45,6 +45,9 @@ Public Class classHS3XML
             ' frmCONNECT falls back to its defaults.
             MsgBox("Could not find XML file HS3data.xml", MsgBoxStyle.Critical, "XML file")
             Throw
+        Finally
+            ' The file is closed on every path, so that it can be written again.
+            If xmlReader IsNot Nothing Then xmlReader.Close()
         End Try
         ' Also reached when no element has that name.
         ReadXML = Nothing

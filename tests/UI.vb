@@ -75,9 +75,6 @@ Friend Module UI
     ''' </summary>
     Public Sub WriteSettings(Optional ByVal Text As String = Nothing)
         If Text Is Nothing Then Text = IO.File.ReadAllText(IO.Path.Combine(StubsFolder, "..", "src", "HS3data.xml"))
-        ' classHS3XML.ReadXML leaves its readers open until they are collected.
-        GC.Collect()
-        GC.WaitForPendingFinalizers()
         IO.File.WriteAllText(IO.Path.Combine(Application.StartupPath, "HS3data.xml"), Text)
     End Sub
 
