@@ -1031,7 +1031,7 @@ Partial Class frmCALIBRATION
         '
         'OpenFileDialog1
         '
-        Me.OpenFileDialog1.DefaultExt = "Table files|*.txt"
+        Me.OpenFileDialog1.DefaultExt = "txt"
         Me.OpenFileDialog1.FileName = "OpenFileDialog1"
         Me.OpenFileDialog1.Filter = "Table files|*.txt"
         Me.OpenFileDialog1.Title = "Load HS3 calibration tables"

@@ -364,9 +364,9 @@ Public Class frmCALIBRATION
             End If
 
         Catch ex As Exception
-            ' Msg holds only the lines gathered before the exception and may be empty. The return
-            ' value is False.
-            Msg = ErrorMsg
+            ' Msg holds the lines gathered before the exception and a line for it, so callers that
+            ' judge by Msg refuse the tables too. The return value is False.
+            Msg = ErrorMsg & "- One or more values could not be checked" & vbCr
             If ShowMsg Then MsgBox("Errors were found in the calibration table(s)." & vbCr & vbCr & "Please check the values.", MsgBoxStyle.Critical, "Table error(s)")
             Retval = False
         End Try

@@ -50,7 +50,8 @@ Public Class CalibrationTests
             For Each Fault In {({"txtREFRH2", "5", "not in ascending order"}),
                                ({"txtREFTEMP2", "-19.95", "less than the minimum difference apart"}),
                                ({"txtCORRH5", "100.5", "RH values out of bounds"}),
-                               ({"txtCORRTEMP5", "300", "temperature values out of bounds (-250 to 250°C)"})}
+                               ({"txtCORRTEMP5", "300", "temperature values out of bounds (-250 to 250°C)"}),
+                               ({"txtCORRTEMP5", "1E+20", "could not be checked"})}
                 Messages.Clear()
                 Run(Sub()
                         Dim Box As Control = Forms.frmCALIBRATION.Controls.Find(Fault(0), True)(0)
