@@ -563,9 +563,9 @@ ErrHandler:
         Dim Year As Integer = MonthYrReg And &HFF
         Dim tmpDate As Date
         Try
-            ' The string is built day first and parsed under the current culture. A value that
+            ' The string is built day first and parsed as such, whatever the culture. A value that
             ' does not parse returns "error".
-            tmpDate = CType(Day & "/" & Month & "/" & Year, Date)
+            tmpDate = Date.ParseExact(Day & "/" & Month & "/" & Year, "d/M/y", Globalization.CultureInfo.InvariantCulture)
             Return Format(tmpDate, "Long date")
         Catch ex As Exception
             Return "error"
@@ -1230,7 +1230,7 @@ SkipTheRest:
     Private Sub btnOPTIONSWINDOW_Click(sender As Object, e As EventArgs) Handles btnOPTIONSWINDOW.Click
         Dim Reply As MsgBoxResult
         If MyLogging.LoggingStarted Then
-            Reply = MsgBox("Data logging is active. Returning to the Options window will stop data logging." & ChrW(13) & ChrW(13) & "Are you sure you want to launch the options window?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "Options window")
+            Reply = MsgBox("Data logging is active. Returning to the Options window will stop data logging." & ChrW(13) & ChrW(13) & "Are you sure you want to launch the options window?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "Options window")
         Else
             Reply = MsgBox("Are you sure you want to launch the options window?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Options window")
         End If

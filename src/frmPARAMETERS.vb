@@ -675,6 +675,8 @@ skipall:
         If OK = True Then
             Call ShowParameters(True)
             MsgBox("Parameters written successfully", MsgBoxStyle.Information, "Write successful")
+        Else
+            MsgBox("Parameters written successfully but they could not be read back.", MsgBoxStyle.Exclamation, "Read error")
         End If
 
 
