@@ -62,7 +62,12 @@ Public Class AcquisitionTests
                 End Sub)
             Assert.False([Get](Function() Chart.AutoScaleEnabled))
             Assert.Equal({-10.0, 50.0}, [Get](Function() {Chart.YAxisMin, Chart.YAxisMax}))
-            Run(Sub() ClickOn(Forms.frmCHARTOPTIONS, "btnRESETCHART"))
+            ' Polling and charting stop first, so that no new point lands between the reset and the check.
+            Run(Sub()
+                    Forms.frmMAIN.tmrmodBUSSERIAL.Stop()
+                    Forms.frmMAIN.tmrSECOND.Stop()
+                    ClickOn(Forms.frmCHARTOPTIONS, "btnRESETCHART")
+                End Sub)
             Assert.All(ChartState(Of List(Of Double()))("Values"), Sub(v) Assert.All(v, Sub(y) Assert.True(Double.IsNaN(y))))
             Assert.Equal(iStripChartXControl.TxiStripChartMode.icMouseModePlot, [Get](Function() Chart.ToolBarMode))
         Finally
