@@ -69,7 +69,7 @@ Public Class frmCHARTOPTIONS
         End With
 
     End Sub
-    Private Sub chkppmvV_CheckedChanged(sender As Object, e As EventArgs) Handles chkRH.CheckedChanged
+    Private Sub chkRH_CheckedChanged(sender As Object, e As EventArgs) Handles chkRH.CheckedChanged
         '=========================================================================================================================
         '-- displays RH data in chart
         '=========================================================================================================================
@@ -84,7 +84,7 @@ Public Class frmCHARTOPTIONS
         End If
     End Sub
 
-    Private Sub chkppmW_CheckedChanged(sender As Object, e As EventArgs) Handles chkTEMPERATURE.CheckedChanged
+    Private Sub chkTEMPERATURE_CheckedChanged(sender As Object, e As EventArgs) Handles chkTEMPERATURE.CheckedChanged
         '=========================================================================================================================
         '-- displays temperature data in chart
         '=========================================================================================================================
@@ -235,7 +235,7 @@ Public Class frmCHARTOPTIONS
         End If
     End Sub
 
-    Private Sub chkmgm3_CheckedChanged(sender As Object, e As EventArgs) Handles chkDEWPOINT.CheckedChanged
+    Private Sub chkDEWPOINT_CheckedChanged(sender As Object, e As EventArgs) Handles chkDEWPOINT.CheckedChanged
         '=========================================================================================================================
         '-- displays dew point data in chart
         '=========================================================================================================================
@@ -249,7 +249,7 @@ Public Class frmCHARTOPTIONS
         End If
     End Sub
 
-    Private Sub chkWvpPA_CheckedChanged(sender As Object, e As EventArgs) Handles chkFROSTPOINT.CheckedChanged
+    Private Sub chkFROSTPOINT_CheckedChanged(sender As Object, e As EventArgs) Handles chkFROSTPOINT.CheckedChanged
         '=========================================================================================================================
         '-- displays frost point data in chart
         '=========================================================================================================================
@@ -263,7 +263,7 @@ Public Class frmCHARTOPTIONS
         End If
     End Sub
 
-    Private Sub chklbsmmscf_CheckedChanged(sender As Object, e As EventArgs) Handles chkWATERACT.CheckedChanged
+    Private Sub chkWATERACT_CheckedChanged(sender As Object, e As EventArgs) Handles chkWATERACT.CheckedChanged
         '=========================================================================================================================
         '-- displays water activity data in chart
         '=========================================================================================================================
@@ -277,7 +277,7 @@ Public Class frmCHARTOPTIONS
         End If
     End Sub
 
-    Private Sub chkDP_CheckedChanged(sender As Object, e As EventArgs) Handles chkABSHUM.CheckedChanged
+    Private Sub chkABSHUM_CheckedChanged(sender As Object, e As EventArgs) Handles chkABSHUM.CheckedChanged
         '=========================================================================================================================
         '-- displays absolute humidity data in chart
         '=========================================================================================================================
@@ -290,7 +290,7 @@ Public Class frmCHARTOPTIONS
             frmMAIN.Chart.SetChannelVisibleInLegend(5, False)
         End If
     End Sub
-    Private Sub chkOVENT_CheckedChanged(sender As Object, e As EventArgs) Handles chkWETBULB.CheckedChanged
+    Private Sub chkWETBULB_CheckedChanged(sender As Object, e As EventArgs) Handles chkWETBULB.CheckedChanged
         '=========================================================================================================================
         '-- displays wet bulb temperature data in chart
         '=========================================================================================================================
@@ -304,7 +304,7 @@ Public Class frmCHARTOPTIONS
         End If
     End Sub
 
-    Private Sub chkFLOW_CheckedChanged(sender As Object, e As EventArgs) Handles chkENTHALPY.CheckedChanged
+    Private Sub chkENTHALPY_CheckedChanged(sender As Object, e As EventArgs) Handles chkENTHALPY.CheckedChanged
         '=========================================================================================================================
         '-- displays enthalpy data in chart
         '=========================================================================================================================
@@ -318,7 +318,7 @@ Public Class frmCHARTOPTIONS
         End If
     End Sub
 
-    Private Sub chkCELLPR_CheckedChanged(sender As Object, e As EventArgs) Handles chkWVP.CheckedChanged
+    Private Sub chkWVP_CheckedChanged(sender As Object, e As EventArgs) Handles chkWVP.CheckedChanged
         '=========================================================================================================================
         '-- displays WVP (water) data in chart
         '=========================================================================================================================
@@ -346,7 +346,7 @@ Public Class frmCHARTOPTIONS
         End If
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btnSHOWALL.Click
+    Private Sub btnSHOWALL_Click(sender As Object, e As EventArgs) Handles btnSHOWALL.Click
         '=========================================================================================================================
         '-- displays all data in chart
         '=========================================================================================================================
