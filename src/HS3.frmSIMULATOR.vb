@@ -1,6 +1,6 @@
 Public Class frmSIMULATOR
 
-#Region "Code to disable the [X] on frmCalibration"
+#Region "Code to disable the [X] on frmSIMULATOR"
 
 	''' <summary>
 	''' &amp;H200 is the Win32 CS_NOCLOSE class style, which greys out Close on the window menu and
@@ -40,7 +40,7 @@ Public Class frmSIMULATOR
 		ExitApp()
 	End Sub
 
-	Private Sub frmCALIBRATION_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+	Private Sub frmSIMULATOR_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 		ControlBox = False
 
 		Me.Text = "HS3 Probe Application Software"
@@ -159,7 +159,7 @@ Public Class frmSIMULATOR
 		btnAPPLYRH.Focus()
 	End Sub
 
-	Private Sub frmCALIBRATION_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Shown
+	Private Sub frmSIMULATOR_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Shown
 		CalFormLoaded = True
 	End Sub
 

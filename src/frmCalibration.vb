@@ -822,7 +822,7 @@ Again:
     End Function
 
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSAVE.Click
+    Private Sub btnSAVE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSAVE.Click
 
         Dim resp As DialogResult
         Dim msg As String

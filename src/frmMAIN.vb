@@ -373,7 +373,7 @@ Public Class frmMAIN
             SetText("< Op1 && 2", lblOP1, Nothing)
         End If
     End Sub
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmMAIN_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.Text = "HS3 Probe Application Software - Galvedor Instruments Ltd."
 
         If SIMULATE Then

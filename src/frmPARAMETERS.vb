@@ -25,7 +25,7 @@ Public Class frmPARAMETERS
     ''' This always returns to frmOPTIONS and hides the calibration and password forms. The flag is
     ''' cleared after Close.
     ''' </summary>
-    Private Sub btnCLOSE_Click(sender As Object, e As EventArgs) Handles btnBACK.Click
+    Private Sub btnBACK_Click(sender As Object, e As EventArgs) Handles btnBACK.Click
         Me.Close()
         ParamWindowShowing = False
         frmCALIBRATION.Hide()
@@ -34,7 +34,7 @@ Public Class frmPARAMETERS
         CentreForm(frmOPTIONS)
         frmOPTIONS.Show()
     End Sub
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnHELP.Click
+    Private Sub btnHELP_Click(sender As Object, e As EventArgs) Handles btnHELP.Click
         Help.ShowHelp(Me, frmMAIN.HelpProvider1.HelpNamespace, HelpNavigator.TopicId, "150")
     End Sub
     ''' <summary>
@@ -848,7 +848,7 @@ skipall:
     ''' <summary>
     ''' Advanced is disabled while the password form is open. frmPASSWORD is passed the button.
     ''' </summary>
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btnADVANCED.Click
+    Private Sub btnADVANCED_Click(sender As Object, e As EventArgs) Handles btnADVANCED.Click
         btnADVANCED.Enabled = False
         frmPASSWORD.ShowMe(btnADVANCED)
     End Sub
