@@ -212,7 +212,7 @@ Public Class frmSIMULATOR
 			' 10 passed to the conversion.
 			If ErrorString = "" Then
 				'fine, change RH:
-				success = modBUS.WriteRegister(modBUSslave, 36, ConvertValueUnsingned(Value, 10))
+				success = modBUS.WriteRegister(modBUSslave, 36, ConvertValueUnsigned(Value, 10))
 
 				If success Then
 					'success, now lock diagnostic mode:

@@ -474,7 +474,7 @@ Public Class frmCALIBRATION
 
         If Not CalFormLoaded Then Exit Sub
 
-        Dim HERE As Boolean = False
+        Dim ControlIsDirty As Boolean = False
 
         If CompareTo Is Nothing Then
             mControl.ForeColor = Color.Red
@@ -486,7 +486,7 @@ Public Class frmCALIBRATION
             myCB = CType(mControl, ComboBox)
             If myCB.SelectedItem <> CompareTo.Text Then
                 myCB.ForeColor = Color.Red
-                HERE = True
+                ControlIsDirty = True
             Else
                 myCB.ForeColor = Color.Black
             End If
@@ -496,7 +496,7 @@ Public Class frmCALIBRATION
             myNUD = CType(mControl, NumericUpDown)
             If Not (Convert.ToDouble(myNUD.Value) = CDbl(CompareTo.Text)) Then
                 myNUD.ForeColor = Color.Red
-                HERE = True
+                ControlIsDirty = True
             Else
                 myNUD.ForeColor = Color.Black
             End If
@@ -505,13 +505,13 @@ Public Class frmCALIBRATION
             myText = CType(mControl, TextBox)
             If Not myText.Text = CompareTo.Text Then
                 myText.ForeColor = Color.Red
-                HERE = True
+                ControlIsDirty = True
             Else
                 myText.ForeColor = Color.Black
             End If
         End If
 
-        If HERE Then btnAPPLY.Enabled = True
+        If ControlIsDirty Then btnAPPLY.Enabled = True
         If TypeOf mControl Is TextBox Then
             'Don't focus on a text box! It CLEARS IT before the user can type anything!!
         Else

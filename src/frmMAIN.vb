@@ -427,12 +427,12 @@ Public Class frmMAIN
     End Sub
 
     Private Sub UpdateParamsWindow()
-        If PARAMFORMLOADED Then
+        If ParamFormLoaded Then
         End If
     End Sub
 
     Private Sub UpdateCalWindow()
-        If CALFORMLOADED Then
+        If CalFormLoaded Then
         End If
     End Sub
     ''' <summary>

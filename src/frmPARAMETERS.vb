@@ -873,24 +873,24 @@ skipall:
     Private Sub btnDEFAULTS_Click(sender As Object, e As EventArgs) Handles btnDEFAULTS.Click
         Dim Yesno As MsgBoxResult = MsgBox("Are you sure you want to apply default values?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Defaults")
         If Yesno = MsgBoxResult.Yes Then
-            Dim PargetC As String = ""
-            Dim PsetC As String = ""
+            Dim Output2Zero As String = ""
+            Dim Output2Span As String = ""
             'get the default settings from xml file
             comboOP1PARAM.SelectedItem = MyXML.ReadXML("Output1Param")
             ' Ranges are stored as "low,high". A value without a comma makes ElementAt(1) throw.
             txtOP1ZERO.Text = Split(MyXML.ReadXML("Output1Range"), ",").ElementAt(0)
             txtOP1SPAN.Text = Split(MyXML.ReadXML("Output1Range"), ",").ElementAt(1)
             comboOP2PARAM.SelectedItem = MyXML.ReadXML("Output2Param")
-            PargetC = Split(MyXML.ReadXML("Output2Range"), ",").ElementAt(0)
-            PsetC = Split(MyXML.ReadXML("Output2Range"), ",").ElementAt(1)
+            Output2Zero = Split(MyXML.ReadXML("Output2Range"), ",").ElementAt(0)
+            Output2Span = Split(MyXML.ReadXML("Output2Range"), ",").ElementAt(1)
             ' Output 2 defaults are taken as °C and converted for °F. With the unit UNKNOWN the
             ' Output 2 boxes are left as they were. Output 1 defaults are never converted.
             If MyHS3.MyParameters.TemperatureUnit = TUnit.DEGF Then
-                txtOP2ZERO.Text = DegCtoF(CType(PargetC, Single))
-                txtOP2SPAN.Text = DegCtoF(CType(PsetC, Single))
+                txtOP2ZERO.Text = DegCtoF(CType(Output2Zero, Single))
+                txtOP2SPAN.Text = DegCtoF(CType(Output2Span, Single))
             ElseIf MyHS3.MyParameters.TemperatureUnit = TUnit.DEGC Then
-                txtOP2ZERO.Text = PargetC
-                txtOP2SPAN.Text = PsetC
+                txtOP2ZERO.Text = Output2Zero
+                txtOP2SPAN.Text = Output2Span
             End If
 
             ' OutputVRange is used directly as the combo index, so 0 selects "<choose value>" and

@@ -138,7 +138,7 @@ Public Module modHS3
         Return CInt(Math.Round(Value * Multiplier)) And &HFFFF
     End Function
 
-    Public Function ConvertValueUnsingned(ByVal Value As Single, ByVal Multiplier As Integer) As Integer
+    Public Function ConvertValueUnsigned(ByVal Value As Single, ByVal Multiplier As Integer) As Integer
         Return CInt(Math.Round(Value * Multiplier))
     End Function
 

@@ -9,7 +9,7 @@ Public Class ConversionTests
         Assert.Equal("0.453", GetUnSignedValue(453, DivBy.DIV_1000))
         Assert.Equal(65484, ConvertValue(-5.2, 10))
         Assert.Equal(235, ConvertValue(23.5, 10))
-        Assert.Equal(425, ConvertValueUnsingned(42.5, 10))
+        Assert.Equal(425, ConvertValueUnsigned(42.5, 10))
     End Sub
 
     <Fact>
