@@ -104,10 +104,10 @@ Public Class frmCALIBRATION
 
         ' Register 33 gives the unit: 1 is °C and 2 is °F. Anything else is kept as UNKNOWN and
         ' shown as "°?".
-        If modBUS.modBUSRegisters(33) = 1 Then
+        If modBUS.modBUSRegisters(33) = classHS3.TUnit.DEGC Then
             MyHS3.MyParameters.TemperatureUnit = classHS3.TUnit.DEGC
             MyHS3.MyParameters.strTempUnit = "°C"
-        ElseIf modBUS.modBUSRegisters(33) = 2 Then
+        ElseIf modBUS.modBUSRegisters(33) = classHS3.TUnit.DEGF Then
             MyHS3.MyParameters.TemperatureUnit = classHS3.TUnit.DEGF
             MyHS3.MyParameters.strTempUnit = "°F"
         Else

@@ -689,9 +689,9 @@ ErrHandler:
 
             ' Register 33 holds the temperature unit: 1 is °C and 2 is °F. Any other value marks
             ' the unit unknown.
-            If Registers(33) = 1 Then
+            If Registers(33) = classHS3.TUnit.DEGC Then
                 .MyParameters.TemperatureUnit = classHS3.TUnit.DEGC
-            ElseIf Registers(33) = 2 Then
+            ElseIf Registers(33) = classHS3.TUnit.DEGF Then
                 .MyParameters.TemperatureUnit = classHS3.TUnit.DEGF
             Else
                 .MyParameters.TemperatureUnit = classHS3.TUnit.UNKNOWN

@@ -213,10 +213,10 @@ Public Class frmPARAMETERS
                 .MyParameters.Output2LowRange = GetHiLoValues(.MyParameters.Output2, ParamList(69))
                 .MyParameters.Output2HighRange = GetHiLoValues(.MyParameters.Output2, ParamList(70))
                 ' Register 33 holds 1 for °C and 2 for °F. Any other value is shown as "?".
-                If ParamList(33) = 1 Then 'deg C
+                If ParamList(33) = TUnit.DEGC Then
                     .MyParameters.TemperatureUnit = TUnit.DEGC
                     .MyParameters.strTempUnit = "°C"
-                ElseIf ParamList(33) = 2 Then 'deg F
+                ElseIf ParamList(33) = TUnit.DEGF Then
                     .MyParameters.TemperatureUnit = TUnit.DEGF
                     .MyParameters.strTempUnit = "°F"
                 Else
@@ -522,9 +522,9 @@ Public Class frmPARAMETERS
         Dim blnRes = modBUS.WriteRegister(modBUSslave, 33, Value)
         If blnRes = True Then
             MyHS3.MyParameters.TemperatureUnit = CType(Value, TUnit)
-            If Value = 1 Then
+            If Value = TUnit.DEGC Then
                 MyHS3.MyParameters.strTempUnit = "°C"
-            ElseIf Value = 2 Then
+            ElseIf Value = TUnit.DEGF Then
                 MyHS3.MyParameters.strTempUnit = "°F"
             Else
                 MyHS3.MyParameters.TemperatureUnit = TUnit.UNKNOWN

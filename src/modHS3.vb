@@ -203,8 +203,8 @@ Public Module modHS3
     ''' </summary>
     Public Function ReadFixedOutputs() As Boolean
         If Not modBUS.ReadHOLDINGREGISTERS(modBUSslave, 33, 5, 600, Nothing) Then Return False
-        MyHS3.MyParameters.TemperatureUnit = If(modBUS.modBUSRegisters(33) = 2, classHS3.TUnit.DEGF, classHS3.TUnit.DEGC)
-        MyHS3.MyParameters.strTempUnit = If(modBUS.modBUSRegisters(33) = 2, "°F", "°C")
+        MyHS3.MyParameters.TemperatureUnit = If(modBUS.modBUSRegisters(33) = classHS3.TUnit.DEGF, classHS3.TUnit.DEGF, classHS3.TUnit.DEGC)
+        MyHS3.MyParameters.strTempUnit = If(modBUS.modBUSRegisters(33) = classHS3.TUnit.DEGF, "°F", "°C")
         MyHS3.MyParameters.FixedRH = GetUnSignedValue(modBUS.modBUSRegisters(36), DivBy.DIV_10)
         MyHS3.MyParameters.FixedTEMP = GetSignedValue(modBUS.modBUSRegisters(37), DivBy.DIV_10)
         Return True
