@@ -714,55 +714,34 @@ Again:
 
         Try
             Dim fd As StreamReader
-            Dim Str As String
 
             ' The file is read as code page 1252, while SaveTables writes with the StreamWriter
             ' default. Plain digits, signs and decimal points encode the same in both.
             fd = New StreamReader(MyFile, Encoding.GetEncoding(1252))
 
-            Str = fd.ReadLine()
-            txtREFRH1.Text = Str
-            Str = fd.ReadLine()
-            txtREFRH2.Text = Str
-            Str = fd.ReadLine()
-            txtREFRH3.Text = Str
-            Str = fd.ReadLine()
-            txtREFRH4.Text = Str
-            Str = fd.ReadLine()
-            txtREFRH5.Text = Str
+            txtREFRH1.Text = fd.ReadLine()
+            txtREFRH2.Text = fd.ReadLine()
+            txtREFRH3.Text = fd.ReadLine()
+            txtREFRH4.Text = fd.ReadLine()
+            txtREFRH5.Text = fd.ReadLine()
 
-            Str = fd.ReadLine()
-            txtCORRH1.Text = Str
-            Str = fd.ReadLine()
-            txtCORRH2.Text = Str
-            Str = fd.ReadLine()
-            txtCORRH3.Text = Str
-            Str = fd.ReadLine()
-            txtCORRH4.Text = Str
-            Str = fd.ReadLine()
-            txtCORRH5.Text = Str
+            txtCORRH1.Text = fd.ReadLine()
+            txtCORRH2.Text = fd.ReadLine()
+            txtCORRH3.Text = fd.ReadLine()
+            txtCORRH4.Text = fd.ReadLine()
+            txtCORRH5.Text = fd.ReadLine()
 
-            Str = fd.ReadLine()
-            txtREFTEMP1.Text = Str
-            Str = fd.ReadLine()
-            txtREFTEMP2.Text = Str
-            Str = fd.ReadLine()
-            txtREFTEMP3.Text = Str
-            Str = fd.ReadLine()
-            txtREFTEMP4.Text = Str
-            Str = fd.ReadLine()
-            txtREFTEMP5.Text = Str
+            txtREFTEMP1.Text = fd.ReadLine()
+            txtREFTEMP2.Text = fd.ReadLine()
+            txtREFTEMP3.Text = fd.ReadLine()
+            txtREFTEMP4.Text = fd.ReadLine()
+            txtREFTEMP5.Text = fd.ReadLine()
 
-            Str = fd.ReadLine()
-            txtCORRTEMP1.Text = Str
-            Str = fd.ReadLine()
-            txtCORRTEMP2.Text = Str
-            Str = fd.ReadLine()
-            txtCORRTEMP3.Text = Str
-            Str = fd.ReadLine()
-            txtCORRTEMP4.Text = Str
-            Str = fd.ReadLine()
-            txtCORRTEMP5.Text = Str
+            txtCORRTEMP1.Text = fd.ReadLine()
+            txtCORRTEMP2.Text = fd.ReadLine()
+            txtCORRTEMP3.Text = fd.ReadLine()
+            txtCORRTEMP4.Text = fd.ReadLine()
+            txtCORRTEMP5.Text = fd.ReadLine()
 
             fd.Close()
 

@@ -361,10 +361,10 @@ Public Class frmLOGGING
                 Label6.ForeColor = Color.Olive
                 ' CStr of .Date gives only the date because the time part is midnight; the hour is
                 ' not padded and the minute is, so 9:05 shows as "9:05".
-                Label6.Text = "LOGGING START:  " & CStr(MyLogging.DelayStartTime.Date) & "  at  " & CStr(MyLogging.DelayStartTime.Hour) & ":" & CStr(MyLogging.DelayStartTime.Minute.ToString("00"))
+                Label6.Text = "LOGGING START:  " & CStr(MyLogging.DelayStartTime.Date) & "  at  " & CStr(MyLogging.DelayStartTime.Hour) & ":" & MyLogging.DelayStartTime.Minute.ToString("00")
 
                 frmMAIN.txtLOGGING_INFO.ForeColor = Color.Olive
-                frmMAIN.txtLOGGING_INFO.Text = "LOGGING STARTS:" & Chr(13) & Chr(10) & CStr(MyLogging.DelayStartTime.Date) & "  at  " & CStr(MyLogging.DelayStartTime.Hour) & ":" & CStr(MyLogging.DelayStartTime.Minute.ToString("00"))
+                frmMAIN.txtLOGGING_INFO.Text = "LOGGING STARTS:" & Chr(13) & Chr(10) & CStr(MyLogging.DelayStartTime.Date) & "  at  " & CStr(MyLogging.DelayStartTime.Hour) & ":" & MyLogging.DelayStartTime.Minute.ToString("00")
 
 
             Else

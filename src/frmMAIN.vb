@@ -549,10 +549,8 @@ ErrHandler:
         Dim Hours As Integer = CType(((RegVal / 256)) And &HFF, Integer)
         Dim Minutes As Integer = RegVal And &HFF
         Dim Seconds As Integer = CType(((SecReg / 256)) And &HFF, Integer)
-        Dim tmpStr As String
 
-        tmpStr = Format(Hours, "00") & ":" & Format(Minutes, "00") & ":" & Format(Seconds, "00")
-        GetInstrumentTime = tmpStr
+        GetInstrumentTime = Format(Hours, "00") & ":" & Format(Minutes, "00") & ":" & Format(Seconds, "00")
 
     End Function
 

@@ -571,10 +571,8 @@ Public Class frmPARAMETERS
                 ' After a successful parameter change the boxes are refilled with the new
                 ' parameter's full range. Those values differ from the old labels, so the limit
                 ' steps below write them.
-                Dim strRangeZero As String = GetOP1Limit(HighOrLow.LOW)
-                Dim strRangeSpan As String = GetOP1Limit(HighOrLow.HIGH)
-                txtOP1ZERO.Text = strRangeZero
-                txtOP1SPAN.Text = strRangeSpan
+                txtOP1ZERO.Text = GetOP1Limit(HighOrLow.LOW)
+                txtOP1SPAN.Text = GetOP1Limit(HighOrLow.HIGH)
 
 
                 ' The spinner and busy cursor are dropped while the modal box is up, then restored
@@ -610,10 +608,8 @@ Public Class frmPARAMETERS
                 ErrStr = ErrStr & Errcode & vbCr
             Else
                 'parameter has changed, therfore limit will change - change limits to match
-                Dim strRangeZero As String = GetOP2Limit(HighOrLow.LOW)
-                Dim strRangeSpan As String = GetOP2Limit(HighOrLow.HIGH)
-                txtOP2ZERO.Text = strRangeZero
-                txtOP2SPAN.Text = strRangeSpan
+                txtOP2ZERO.Text = GetOP2Limit(HighOrLow.LOW)
+                txtOP2SPAN.Text = GetOP2Limit(HighOrLow.HIGH)
 
                 Spinner(False)
                 SetCursor(Me, Cursors.Default)
