@@ -39,15 +39,6 @@ Public Class classHS3
         ENTHALPY = 8
         WVP_WATER = 9
         WVP_ICE = 10
-        ' The same codes under the names that the forms use.
-        TEMPERATURE = TEMP
-        HUMIDITY = RH
-        DEWPOINT = DP
-        FROSTPOINT = FP
-        WATERACTIVITY = WATERACT
-        ABSHUMIDITY = ABSHUM
-        WATER_VP = WVP_WATER
-        ICE_VP = WVP_ICE
     End Enum
 
     Enum SENSING_ERROR

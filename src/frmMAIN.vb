@@ -181,13 +181,13 @@ Public Class frmMAIN
 
                 Case classHS3.OutPut.RH
                     OP1Value = CType(.MyParameters.RH, Single)
-                Case classHS3.OutPut.TEMPERATURE
+                Case classHS3.OutPut.TEMP
                     OP1Value = CType(.MyParameters.Temperature, Single)
-                Case classHS3.OutPut.DEWPOINT
+                Case classHS3.OutPut.DP
                     OP1Value = CType(.MyParameters.DewPoint, Single)
-                Case classHS3.OutPut.FROSTPOINT
+                Case classHS3.OutPut.FP
                     OP1Value = CType(.MyParameters.FrostPoint, Single)
-                Case classHS3.OutPut.WATERACTIVITY
+                Case classHS3.OutPut.WATERACT
                     OP1Value = CType(.MyParameters.WaterActivity, Single)
                 Case classHS3.OutPut.ABSHUM
                     OP1Value = CType(.MyParameters.AbsoluteHumidity, Single)
@@ -195,9 +195,9 @@ Public Class frmMAIN
                     OP1Value = CType(.MyParameters.WetBulb, Single)
                 Case classHS3.OutPut.ENTHALPY
                     OP1Value = CType(.MyParameters.Enthalpy, Single)
-                Case classHS3.OutPut.WATER_VP
+                Case classHS3.OutPut.WVP_WATER
                     OP1Value = CType(.MyParameters.FLOAT_WaterVapourPressureOverWater, Single)
-                Case classHS3.OutPut.ICE_VP
+                Case classHS3.OutPut.WVP_ICE
                     OP1Value = CType(.MyParameters.FLOAT_WaterVapourPressureOverIce, Single)
             End Select
             OP1Value = OP1Value - CType(.MyParameters.Output1LowRange, Single)
@@ -209,13 +209,13 @@ Public Class frmMAIN
 
                 Case classHS3.OutPut.RH
                     OP2Value = CType(.MyParameters.RH, Single)
-                Case classHS3.OutPut.TEMPERATURE
+                Case classHS3.OutPut.TEMP
                     OP2Value = CType(.MyParameters.Temperature, Single)
-                Case classHS3.OutPut.DEWPOINT
+                Case classHS3.OutPut.DP
                     OP2Value = CType(.MyParameters.DewPoint, Single)
-                Case classHS3.OutPut.FROSTPOINT
+                Case classHS3.OutPut.FP
                     OP2Value = CType(.MyParameters.FrostPoint, Single)
-                Case classHS3.OutPut.WATERACTIVITY
+                Case classHS3.OutPut.WATERACT
                     OP2Value = CType(.MyParameters.WaterActivity, Single)
                 Case classHS3.OutPut.ABSHUM
                     OP2Value = CType(.MyParameters.AbsoluteHumidity, Single)
@@ -223,9 +223,9 @@ Public Class frmMAIN
                     OP2Value = CType(.MyParameters.WetBulb, Single)
                 Case classHS3.OutPut.ENTHALPY
                     OP2Value = CType(.MyParameters.Enthalpy, Single)
-                Case classHS3.OutPut.WATER_VP
+                Case classHS3.OutPut.WVP_WATER
                     OP2Value = CType(.MyParameters.FLOAT_WaterVapourPressureOverWater, Single)
-                Case classHS3.OutPut.ICE_VP
+                Case classHS3.OutPut.WVP_ICE
                     OP2Value = CType(.MyParameters.FLOAT_WaterVapourPressureOverIce, Single)
             End Select
             OP2Value = OP2Value - CType(.MyParameters.Output2LowRange, Single)
@@ -271,13 +271,13 @@ Public Class frmMAIN
         Select Case Output1
             Case classHS3.OutPut.RH
                 OP1RowPos = 1
-            Case classHS3.OutPut.TEMPERATURE
+            Case classHS3.OutPut.TEMP
                 OP1RowPos = 2
-            Case classHS3.OutPut.DEWPOINT
+            Case classHS3.OutPut.DP
                 OP1RowPos = 3
-            Case classHS3.OutPut.FROSTPOINT
+            Case classHS3.OutPut.FP
                 OP1RowPos = 4
-            Case classHS3.OutPut.WATERACTIVITY
+            Case classHS3.OutPut.WATERACT
                 OP1RowPos = 5
             Case classHS3.OutPut.ABSHUM
                 OP1RowPos = 6
@@ -285,22 +285,22 @@ Public Class frmMAIN
                 OP1RowPos = 7
             Case classHS3.OutPut.ENTHALPY
                 OP1RowPos = 8
-            Case classHS3.OutPut.WATER_VP
+            Case classHS3.OutPut.WVP_WATER
                 OP1RowPos = 9
-            Case classHS3.OutPut.ICE_VP
+            Case classHS3.OutPut.WVP_ICE
                 OP1RowPos = 10
         End Select
 
         Select Case Output2
             Case classHS3.OutPut.RH
                 OP2RowPos = 1
-            Case classHS3.OutPut.TEMPERATURE
+            Case classHS3.OutPut.TEMP
                 OP2RowPos = 2
-            Case classHS3.OutPut.DEWPOINT
+            Case classHS3.OutPut.DP
                 OP2RowPos = 3
-            Case classHS3.OutPut.FROSTPOINT
+            Case classHS3.OutPut.FP
                 OP2RowPos = 4
-            Case classHS3.OutPut.WATERACTIVITY
+            Case classHS3.OutPut.WATERACT
                 OP2RowPos = 5
             Case classHS3.OutPut.ABSHUM
                 OP2RowPos = 6
@@ -308,9 +308,9 @@ Public Class frmMAIN
                 OP2RowPos = 7
             Case classHS3.OutPut.ENTHALPY
                 OP2RowPos = 8
-            Case classHS3.OutPut.WATER_VP
+            Case classHS3.OutPut.WVP_WATER
                 OP2RowPos = 9
-            Case classHS3.OutPut.ICE_VP
+            Case classHS3.OutPut.WVP_ICE
                 OP2RowPos = 10
         End Select
 

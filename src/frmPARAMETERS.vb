@@ -278,11 +278,11 @@ Public Class frmPARAMETERS
 
         'convert GUI value to HS3 register value
         Select Case MyHS3.MyParameters.Output2
-            Case OutPut.HUMIDITY, OutPut.ABSHUMIDITY
+            Case OutPut.RH, OutPut.ABSHUM
                 regVal = CType(CType(Value, Single) * 10, Integer)
-            Case OutPut.TEMPERATURE, OutPut.DEWPOINT, OutPut.FROSTPOINT, OutPut.WETBULB, OutPut.ENTHALPY
+            Case OutPut.TEMP, OutPut.DP, OutPut.FP, OutPut.WETBULB, OutPut.ENTHALPY
                 regVal = ConvertValue(CType(Value, Single), 10)
-            Case OutPut.WATERACTIVITY
+            Case OutPut.WATERACT
                 regVal = CType(CType(Value, Single) * 1000, Integer)
             Case OutPut.WVP_WATER, OutPut.WVP_ICE
                 regVal = CType(Value, Integer)
@@ -321,11 +321,11 @@ Public Class frmPARAMETERS
 
         'convert GUI value to HS3 register value
         Select Case MyHS3.MyParameters.Output1
-            Case OutPut.HUMIDITY, OutPut.ABSHUMIDITY
+            Case OutPut.RH, OutPut.ABSHUM
                 regVal = CType(CType(Value, Single) * 10, Integer)
-            Case OutPut.TEMPERATURE, OutPut.DEWPOINT, OutPut.FROSTPOINT, OutPut.WETBULB, OutPut.ENTHALPY
+            Case OutPut.TEMP, OutPut.DP, OutPut.FP, OutPut.WETBULB, OutPut.ENTHALPY
                 regVal = ConvertValue(CType(Value, Single), 10)
-            Case OutPut.WATERACTIVITY
+            Case OutPut.WATERACT
                 regVal = CType(CType(Value, Single) * 1000, Integer)
             Case OutPut.WVP_WATER, OutPut.WVP_ICE
                 regVal = CType(Value, Integer)
@@ -348,31 +348,31 @@ Public Class frmPARAMETERS
         'HighLow -> 0 = low, 1 = high
         Dim Result As String
         Select Case MyHS3.MyParameters.Output2
-            Case OutPut.HUMIDITY
+            Case OutPut.RH
                 Result = MyHS3.MyLimits.RHLimits(HighLow)
-            Case OutPut.ABSHUMIDITY
+            Case OutPut.ABSHUM
                 Result = MyHS3.MyLimits.AbshumidityLimits(HighLow)
             Case OutPut.ENTHALPY
                 Result = MyHS3.MyLimits.EnthalpyLimits(HighLow)
-            Case OutPut.TEMPERATURE
+            Case OutPut.TEMP
                 If MyHS3.MyParameters.TemperatureUnit = TUnit.DEGC Then
                     Result = MyHS3.MyLimits.TemperatureLimits(HighLow)
                 Else
                     Result = DegCtoF(MyHS3.MyLimits.TemperatureLimits(HighLow))
                 End If
-            Case OutPut.DEWPOINT
+            Case OutPut.DP
                 If MyHS3.MyParameters.TemperatureUnit = TUnit.DEGC Then
                     Result = MyHS3.MyLimits.DewpointLimits(HighLow)
                 Else
                     Result = DegCtoF(MyHS3.MyLimits.DewpointLimits(HighLow))
                 End If
-            Case OutPut.FROSTPOINT
+            Case OutPut.FP
                 If MyHS3.MyParameters.TemperatureUnit = TUnit.DEGC Then
                     Result = MyHS3.MyLimits.FrostpointLimits(HighLow)
                 Else
                     Result = DegCtoF(MyHS3.MyLimits.FrostpointLimits(HighLow))
                 End If
-            Case OutPut.WATERACTIVITY
+            Case OutPut.WATERACT
                 Result = MyHS3.MyLimits.WaterActivityLimits(HighLow)
             Case OutPut.WETBULB
                 If MyHS3.MyParameters.TemperatureUnit = TUnit.DEGC Then
@@ -397,31 +397,31 @@ Public Class frmPARAMETERS
         'HighLow -> 0 = low, 1 = high
         Dim Result As String
         Select Case MyHS3.MyParameters.Output1
-            Case OutPut.HUMIDITY
+            Case OutPut.RH
                 Result = MyHS3.MyLimits.RHLimits(HighLow)
-            Case OutPut.ABSHUMIDITY
+            Case OutPut.ABSHUM
                 Result = MyHS3.MyLimits.AbshumidityLimits(HighLow)
             Case OutPut.ENTHALPY
                 Result = MyHS3.MyLimits.EnthalpyLimits(HighLow)
-            Case OutPut.TEMPERATURE
+            Case OutPut.TEMP
                 If MyHS3.MyParameters.TemperatureUnit = TUnit.DEGC Then
                     Result = MyHS3.MyLimits.TemperatureLimits(HighLow)
                 Else
                     Result = DegCtoF(MyHS3.MyLimits.TemperatureLimits(HighLow))
                 End If
-            Case OutPut.DEWPOINT
+            Case OutPut.DP
                 If MyHS3.MyParameters.TemperatureUnit = TUnit.DEGC Then
                     Result = MyHS3.MyLimits.DewpointLimits(HighLow)
                 Else
                     Result = DegCtoF(MyHS3.MyLimits.DewpointLimits(HighLow))
                 End If
-            Case OutPut.FROSTPOINT
+            Case OutPut.FP
                 If MyHS3.MyParameters.TemperatureUnit = TUnit.DEGC Then
                     Result = MyHS3.MyLimits.FrostpointLimits(HighLow)
                 Else
                     Result = DegCtoF(MyHS3.MyLimits.FrostpointLimits(HighLow))
                 End If
-            Case OutPut.WATERACTIVITY
+            Case OutPut.WATERACT
                 Result = MyHS3.MyLimits.WaterActivityLimits(HighLow)
             Case OutPut.WETBULB
                 If MyHS3.MyParameters.TemperatureUnit = TUnit.DEGC Then
@@ -456,11 +456,11 @@ Public Class frmPARAMETERS
 
         'convert GUI value to HS3 register value
         Select Case MyHS3.MyParameters.Output2
-            Case OutPut.HUMIDITY, OutPut.ABSHUMIDITY
+            Case OutPut.RH, OutPut.ABSHUM
                 regVal = CType(CType(Value, Single) * 10, Integer)
-            Case OutPut.TEMPERATURE, OutPut.DEWPOINT, OutPut.FROSTPOINT, OutPut.WETBULB, OutPut.ENTHALPY
+            Case OutPut.TEMP, OutPut.DP, OutPut.FP, OutPut.WETBULB, OutPut.ENTHALPY
                 regVal = ConvertValue(CType(Value, Single), 10)
-            Case OutPut.WATERACTIVITY
+            Case OutPut.WATERACT
                 regVal = CType(CType(Value, Single) * 1000, Integer)
             Case OutPut.WVP_WATER, OutPut.WVP_ICE
                 regVal = CType(Value, Integer)
@@ -495,11 +495,11 @@ Public Class frmPARAMETERS
 
         'convert GUI value to HS3 register value
         Select Case MyHS3.MyParameters.Output1
-            Case OutPut.HUMIDITY, OutPut.ABSHUMIDITY
+            Case OutPut.RH, OutPut.ABSHUM
                 regVal = CType(CType(Value, Single) * 10, Integer)
-            Case OutPut.TEMPERATURE, OutPut.DEWPOINT, OutPut.FROSTPOINT, OutPut.WETBULB, OutPut.ENTHALPY
+            Case OutPut.TEMP, OutPut.DP, OutPut.FP, OutPut.WETBULB, OutPut.ENTHALPY
                 regVal = ConvertValue(CType(Value, Single), 10)
-            Case OutPut.WATERACTIVITY
+            Case OutPut.WATERACT
                 regVal = CType(CType(Value, Single) * 1000, Integer)
             Case OutPut.WVP_WATER, OutPut.WVP_ICE
                 regVal = CType(Value, Integer)

@@ -19,11 +19,11 @@ Public Class ConversionTests
 
     <Fact>
     Public Sub RangeRegistersDecodeByTheOutputTheyBelongTo()
-        Assert.Equal("90.5", GetHiLoValues(classHS3.OutPut.HUMIDITY, 905))
-        Assert.Equal("-12.5", GetHiLoValues(classHS3.OutPut.TEMPERATURE, 65411))
+        Assert.Equal("90.5", GetHiLoValues(classHS3.OutPut.RH, 905))
+        Assert.Equal("-12.5", GetHiLoValues(classHS3.OutPut.TEMP, 65411))
         Assert.Equal("-12.5", GetHiLoValues(classHS3.OutPut.ENTHALPY, 65411))
-        Assert.Equal("0.75", GetHiLoValues(classHS3.OutPut.WATERACTIVITY, 750))
-        Assert.Equal("40000", GetHiLoValues(classHS3.OutPut.WATER_VP, 40000))
+        Assert.Equal("0.75", GetHiLoValues(classHS3.OutPut.WATERACT, 750))
+        Assert.Equal("40000", GetHiLoValues(classHS3.OutPut.WVP_WATER, 40000))
     End Sub
 
 End Class
