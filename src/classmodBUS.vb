@@ -170,11 +170,6 @@ Public Class classmodBUS
         Return True
     End Function
 
-    Public Function ReadRegister(ByVal Slave As Integer, ByVal Start As Integer, ByVal Count As Integer,
-                                 ByVal TimeoutMs As Integer, ByVal TrafficBox As TextBox) As Boolean
-        Return ReadHOLDINGREGISTERS(Slave, Start, Count, TimeoutMs, TrafficBox)
-    End Function
-
     ''' <summary>
     ''' Function 6; the reply echoes the request.
     ''' </summary>

@@ -77,7 +77,7 @@ Public Class frmCALIBRATION
 
         ' Twenty registers from 80 cover both tables: temperature pairs in 80 to 89 and RH pairs
         ' in 90 to 99. Results land in modBUSRegisters indexed by register number.
-        Results = modBUS.ReadRegister(modBUSslave, 80, 20, 800, Nothing)  'Read tables into modBUS registers
+        Results = modBUS.ReadHOLDINGREGISTERS(modBUSslave, 80, 20, 800, Nothing)  'Read tables into modBUS registers
         If Not Results Then Return False
 
         'READ TABLES FROM MODBUS REGISTERS INTO VARIABLES
@@ -99,7 +99,7 @@ Public Class frmCALIBRATION
         'Get temperature unit
         DelaymS(200)
 
-        Results = modBUS.ReadRegister(modBUSslave, 33, 1, 500, Nothing)
+        Results = modBUS.ReadHOLDINGREGISTERS(modBUSslave, 33, 1, 500, Nothing)
         If Not Results Then Return False
 
         ' Register 33 gives the unit: 1 is °C and 2 is °F. Anything else is kept as UNKNOWN and

@@ -185,7 +185,7 @@ Public Class frmPARAMETERS
         Dim OK As Boolean
         ' ParamList is indexed by the same register numbers that the Set functions write: 64
         ' range, 65 and 66 parameters, 67 to 70 limits, 33 temperature unit.
-        OK = modBUS.ReadRegister(modBUSslave, 32, 40, 600, _
+        OK = modBUS.ReadHOLDINGREGISTERS(modBUSslave, 32, 40, 600, _
                                     Nothing)
         If OK = True And modBUS.STATUS = "OK" Then
 
@@ -685,7 +685,7 @@ skipall:
         'checks PSU voltage OK for output range (vAddress 400 = %MW401 in VijeoDesigner)
 
         DelaymS(300) 'wait
-        Dim OK As Boolean = modBUS.ReadRegister(modBUSslave, 32, 1, 400, Nothing)
+        Dim OK As Boolean = modBUS.ReadHOLDINGREGISTERS(modBUSslave, 32, 1, 400, Nothing)
         If OK = True Then
             ' 512 is bit 9; other bits in the register are ignored.
             If (modBUS.modBUSRegisters(32) And 512) = 512 Then

@@ -21,7 +21,7 @@ Public Class ModbusTests
     <Fact>
     Public Sub ProbeAnswersARegisterItDoesNotHoldWithAnException()
         Assert.True(Connect(1))
-        Assert.False([Get](Function() modBUS.ReadRegister(1, 120, 10, 600, Nothing)))
+        Assert.False([Get](Function() modBUS.ReadHOLDINGREGISTERS(1, 120, 10, 600, Nothing)))
         Assert.Equal("Modbus exception 2", modBUS.STATUS)
     End Sub
 

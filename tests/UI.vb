@@ -177,7 +177,7 @@ Friend Module UI
     ''' A register as the probe stand-in now holds it, read through the program's own Modbus master.
     ''' </summary>
     Public Function ProbeRegister(ByVal Register As Integer) As Integer
-        Assert.True([Get](Function() modBUS.ReadRegister(modBUSslave, Register, 1, 600, Nothing)), modBUS.STATUS)
+        Assert.True([Get](Function() modBUS.ReadHOLDINGREGISTERS(modBUSslave, Register, 1, 600, Nothing)), modBUS.STATUS)
         Return modBUS.modBUSRegisters(Register)
     End Function
 
