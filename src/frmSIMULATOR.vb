@@ -189,8 +189,8 @@ Public Class frmSIMULATOR
 	End Sub
 
 	Private Function WriteValue(ByVal Value As String, ByVal Op As WhichOutput, ByRef Err As String) As Boolean
-		' Register 63 is unlocked before the value is checked or written, and relocked with &HFFFF
-		' on every path after that, whether the value was written or not.
+		' A value that is not a number is refused before register 63 is unlocked. Once unlocked, it
+		' is relocked with &HFFFF on every path, whether the value was written or not.
 		If Not IsNumeric(Value) Then Err = "The value is not a number." : Return False
 		Dim success As Boolean = modBUS.WriteRegister(modBUSslave, 63, 24887) 'unlock diagnostic mode
 
